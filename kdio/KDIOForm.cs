@@ -60,6 +60,7 @@ namespace KxxRLSample
             this.Label2 = new Label();
             this.Label1 = new Label();
             this.Timer1 = new Timer(this.components);
+            this.ImageList1 = new ImageList(this.components);
             this.ID1 = new GroupBox();
             this.CheckBox2 = new CheckBox();
             this.Button1 = new Button();
@@ -114,6 +115,10 @@ namespace KxxRLSample
             this.GRP1.SuspendLayout();
             ((System.ComponentModel.ISupportInitialize)(this.RLLED1)).BeginInit();
             this.SuspendLayout();
+            this.ImageList1.ImageStream = (ImageListStreamer)resources.GetObject("ImageList1.ImageStream");
+            this.ImageList1.TransparentColor = Color.Transparent;
+            this.ImageList1.Images.SetKeyName(0, "Bitmap1.bmp");
+            this.ImageList1.Images.SetKeyName(1, "Bitmap2.bmp");
             this.RLST7.BorderStyle = BorderStyle.Fixed3D;
             Label statusLabel = this.RLST7;
             Point point = new Point(0x48, 160);
@@ -1164,6 +1169,18 @@ namespace KxxRLSample
         }
 
         /// <summary>
+        /// Batch output: writes the eight states recorded in RLOFLG to the device at once.
+        /// </summary>
+        private void Button1_Click(object sender, EventArgs e)
+        {
+            short result = TUSBKDIO.TUSBKRL_Set(Conversions.ToShort(this.DevId), Conversions.ToByte(this.RLOFLG));
+            if (result != 0)
+            {
+                TUSBKDIO.TUSBKRL_ErrorDisp(result);
+            }
+        }
+
+        /// <summary>
         /// Writes one output straight to the device whenever its checkbox changes, whether by the
         /// user or by SetId. These writes never go through the batch value RLOFLG. Any state other
         /// than Unchecked, including Indeterminate, is sent as 1.
@@ -1789,7 +1806,15 @@ namespace KxxRLSample
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
+                if (this._Button1 != null)
+                {
+                    this._Button1.Click -= new EventHandler(this.Button1_Click);
+                }
                 this._Button1 = value;
+                if (this._Button1 != null)
+                {
+                    this._Button1.Click += new EventHandler(this.Button1_Click);
+                }
             }
         }
 
