@@ -30,22 +30,20 @@ static int attached(short id)
     return found;
 }
 
-static short check(short id)
+void TUSBKRL_Load(void) { loaded = 1; }
+
+void TUSBKRL_Unload(void) { loaded = 0; }
+
+short TUSBKRL_Chk(short id)
 {
     if (!loaded)
         return 2;
     return attached(id) ? 0 : 6;
 }
 
-void TUSBKRL_Load(void) { loaded = 1; }
-
-void TUSBKRL_Unload(void) { loaded = 0; }
-
-short TUSBKRL_Chk(short id) { return check(id); }
-
 short TUSBKRL_Read(short id, unsigned char *data)
 {
-    short result = check(id);
+    short result = TUSBKRL_Chk(id);
     if (result == 0)
         *data = outputs[id];
     return result;
@@ -53,7 +51,7 @@ short TUSBKRL_Read(short id, unsigned char *data)
 
 short TUSBKRL_Set(short id, unsigned char data)
 {
-    short result = check(id);
+    short result = TUSBKRL_Chk(id);
     if (result == 0)
         outputs[id] = data;
     return result;
@@ -61,7 +59,7 @@ short TUSBKRL_Set(short id, unsigned char data)
 
 short TUSBKRL_BitSet(short id, unsigned char bit, unsigned char data)
 {
-    short result = check(id);
+    short result = TUSBKRL_Chk(id);
     if (result != 0)
         return result;
     if (bit > 7 || data > 1)
