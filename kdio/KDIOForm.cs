@@ -806,15 +806,18 @@ namespace KxxRLSample
         }
 
         /// <summary>
-        /// Reads the device's output byte and writes On or Off into status label n for bit n. The
-        /// return code of the read is not acted on here, so a failed read shows whatever devStat
-        /// still holds, which starts at 0 and gives all Off.
+        /// Reads the device's output byte and writes On or Off into status label n for bit n. A
+        /// failed read leaves the labels and the lamp as they were.
         /// </summary>
         private void IoCheck()
         {
             short index = 0;
             byte devStat = 0;
             short readResult = unchecked((short)(TUSBKDIO.TUSBKRL_Read(Conversions.ToShort(this.DevId), ref devStat)));
+            if (readResult != 0)
+            {
+                return;
+            }
             int mask = 1;
             do
             {
@@ -832,10 +835,14 @@ namespace KxxRLSample
                 index = unchecked((short)(index + 1));
             }
             while (index <= 7);
-            // Only bit 0 drives a picture change, on RLLED1.
+            // Only bit 0 drives a picture change, on RLLED1: image 1 when on, image 0 when off.
             if ((devStat & 1) != 0)
             {
                 this.RLLED1.Image = this.ImageList1.Images[1];
+            }
+            else
+            {
+                this.RLLED1.Image = this.ImageList1.Images[0];
             }
         }
 
