@@ -59,6 +59,10 @@ Partial Public Class KRLForm
         'I/Oチェック（ボタンの表示）
         Dim result As Short
         result = TUSBKRL_Read(DevId, DIO)
+        ' A failed read leaves every lamp as it was.
+        If result <> 0 Then
+            Exit Sub
+        End If
 
         ' Bit n of DIO drives lamp n+1. A set bit shows image 0 and a clear bit shows image 1.
         ' With Option Strict Off a nonzero And result counts as True, so DIO = &H05 lights only
