@@ -1,5 +1,3 @@
-using Microsoft.VisualBasic;
-using Microsoft.VisualBasic.CompilerServices;
 using System;
 using System.Diagnostics;
 using System.Drawing;
@@ -281,7 +279,7 @@ namespace KxxRLSample
             outputLabelSize.Size = size;
             this.Label1.TabIndex = 2;
             this.Label1.Text = "Output";
-            this.ID1.BackColor = Color.FromArgb(0x80, 0xff, 0xff);
+            this.ID1.BackColor = Color.FromArgb(128, 255, 255);
             this.ID1.Controls.Add(this.CheckBox2);
             this.ID1.Controls.Add(this.Button1);
             this.ID1.Controls.Add(this.CheckBox1);
@@ -682,10 +680,8 @@ namespace KxxRLSample
             this.RLON1.TabIndex = 0;
             this.RLON1.Text = "ON";
             this.RLON1.UseVisualStyleBackColor = true;
-            SizeF scaleSize = new SizeF(5f, 12f);
-            this.AutoScaleBaseSize = new Size((int)Math.Round((double)scaleSize.Width), (int)Math.Round((double)scaleSize.Height));
-            size = new Size(910, 390);
-            this.ClientSize = size;
+            this.AutoScaleBaseSize = new Size(5, 12);
+            this.ClientSize = new Size(910, 390);
             this.ControlBox = false;
             this.Controls.Add(this.ID1);
             this.Controls.Add(this.RLST4);
@@ -737,13 +733,13 @@ namespace KxxRLSample
         public void SetId(short Id)
         {
             this.DevId = Id;
-            this.Text = "ID = " + Conversions.ToString(this.DevId) + "  Panel";
+            this.Text = "ID = " + this.DevId + "  Panel";
             // Receives the output byte: bit n is output n, so 0x05 means outputs 0 and 2 are on.
             byte devStat = 0;
-            int result = TUSBKDIO.TUSBKRL_Read(Conversions.ToShort(this.DevId), ref devStat);
+            short result = TUSBKDIO.TUSBKRL_Read(this.DevId, ref devStat);
             if (result != 0)
             {
-                TUSBKDIO.TUSBKRL_ErrorDisp(Conversions.ToShort(result));
+                TUSBKDIO.TUSBKRL_ErrorDisp(result);
                 this.Close();
             }
             else
@@ -764,8 +760,8 @@ namespace KxxRLSample
                     }
                     // The mask walks 1, 2, 4 … 128, one bit per output; index 0..7 keeps it inside
                     // the byte.
-                    mask = unchecked(mask * 2);
-                    index = Conversions.ToByte((int)(index + 1));
+                    mask *= 2;
+                    index++;
                 }
                 while (index <= 7);
                 // Runs once right away so the labels show the state before the first timer tick.
@@ -813,7 +809,7 @@ namespace KxxRLSample
         {
             short index = 0;
             byte devStat = 0;
-            short readResult = unchecked((short)(TUSBKDIO.TUSBKRL_Read(Conversions.ToShort(this.DevId), ref devStat)));
+            short readResult = TUSBKDIO.TUSBKRL_Read(this.DevId, ref devStat);
             if (readResult != 0)
             {
                 return;
@@ -829,10 +825,8 @@ namespace KxxRLSample
                 {
                     this.RLST[index].Text = "Off";
                 }
-                // Doubling from 1 over eight passes yields 1 through 128, never past the byte, so
-                // the short cast cannot overflow.
-                mask = unchecked((short)(mask * 2));
-                index = unchecked((short)(index + 1));
+                mask *= 2;
+                index++;
             }
             while (index <= 7);
             // Only bit 0 drives a picture change, on RLLED1: image 1 when on, image 0 when off.
@@ -863,7 +857,7 @@ namespace KxxRLSample
             }
             else
             {
-                result = TUSBKDIO.TUSBKRL_BitSet(Conversions.ToShort(this.DevId), 0, 1);
+                result = TUSBKDIO.TUSBKRL_BitSet(this.DevId, 0, 1);
             }
             if (result != 0)
             {
@@ -886,7 +880,7 @@ namespace KxxRLSample
             }
             else
             {
-                result = TUSBKDIO.TUSBKRL_BitSet(Conversions.ToShort(this.DevId), 0, 0);
+                result = TUSBKDIO.TUSBKRL_BitSet(this.DevId, 0, 0);
             }
             if (result != 0)
             {
@@ -906,7 +900,7 @@ namespace KxxRLSample
             }
             else
             {
-                result = TUSBKDIO.TUSBKRL_BitSet(Conversions.ToShort(this.DevId), 1, 1);
+                result = TUSBKDIO.TUSBKRL_BitSet(this.DevId, 1, 1);
             }
             if (result != 0)
             {
@@ -926,7 +920,7 @@ namespace KxxRLSample
             }
             else
             {
-                result = TUSBKDIO.TUSBKRL_BitSet(Conversions.ToShort(this.DevId), 1, 0);
+                result = TUSBKDIO.TUSBKRL_BitSet(this.DevId, 1, 0);
             }
             if (result != 0)
             {
@@ -946,7 +940,7 @@ namespace KxxRLSample
             }
             else
             {
-                result = TUSBKDIO.TUSBKRL_BitSet(Conversions.ToShort(this.DevId), 2, 1);
+                result = TUSBKDIO.TUSBKRL_BitSet(this.DevId, 2, 1);
             }
             if (result != 0)
             {
@@ -966,7 +960,7 @@ namespace KxxRLSample
             }
             else
             {
-                result = TUSBKDIO.TUSBKRL_BitSet(Conversions.ToShort(this.DevId), 2, 0);
+                result = TUSBKDIO.TUSBKRL_BitSet(this.DevId, 2, 0);
             }
             if (result != 0)
             {
@@ -986,7 +980,7 @@ namespace KxxRLSample
             }
             else
             {
-                result = TUSBKDIO.TUSBKRL_BitSet(Conversions.ToShort(this.DevId), 3, 1);
+                result = TUSBKDIO.TUSBKRL_BitSet(this.DevId, 3, 1);
             }
             if (result != 0)
             {
@@ -1007,7 +1001,7 @@ namespace KxxRLSample
             }
             else
             {
-                result = TUSBKDIO.TUSBKRL_BitSet(Conversions.ToShort(this.DevId), 3, 0);
+                result = TUSBKDIO.TUSBKRL_BitSet(this.DevId, 3, 0);
             }
             if (result != 0)
             {
@@ -1027,7 +1021,7 @@ namespace KxxRLSample
             }
             else
             {
-                result = TUSBKDIO.TUSBKRL_BitSet(Conversions.ToShort(this.DevId), 4, 1);
+                result = TUSBKDIO.TUSBKRL_BitSet(this.DevId, 4, 1);
             }
             if (result != 0)
             {
@@ -1047,7 +1041,7 @@ namespace KxxRLSample
             }
             else
             {
-                result = TUSBKDIO.TUSBKRL_BitSet(Conversions.ToShort(this.DevId), 4, 0);
+                result = TUSBKDIO.TUSBKRL_BitSet(this.DevId, 4, 0);
             }
             if (result != 0)
             {
@@ -1067,7 +1061,7 @@ namespace KxxRLSample
             }
             else
             {
-                result = TUSBKDIO.TUSBKRL_BitSet(Conversions.ToShort(this.DevId), 5, 1);
+                result = TUSBKDIO.TUSBKRL_BitSet(this.DevId, 5, 1);
             }
             if (result != 0)
             {
@@ -1087,7 +1081,7 @@ namespace KxxRLSample
             }
             else
             {
-                result = TUSBKDIO.TUSBKRL_BitSet(Conversions.ToShort(this.DevId), 5, 0);
+                result = TUSBKDIO.TUSBKRL_BitSet(this.DevId, 5, 0);
             }
             if (result != 0)
             {
@@ -1107,7 +1101,7 @@ namespace KxxRLSample
             }
             else
             {
-                result = TUSBKDIO.TUSBKRL_BitSet(Conversions.ToShort(this.DevId), 6, 1);
+                result = TUSBKDIO.TUSBKRL_BitSet(this.DevId, 6, 1);
             }
             if (result != 0)
             {
@@ -1127,7 +1121,7 @@ namespace KxxRLSample
             }
             else
             {
-                result = TUSBKDIO.TUSBKRL_BitSet(Conversions.ToShort(this.DevId), 6, 0);
+                result = TUSBKDIO.TUSBKRL_BitSet(this.DevId, 6, 0);
             }
             if (result != 0)
             {
@@ -1147,7 +1141,7 @@ namespace KxxRLSample
             }
             else
             {
-                result = TUSBKDIO.TUSBKRL_BitSet(Conversions.ToShort(this.DevId), 7, 1);
+                result = TUSBKDIO.TUSBKRL_BitSet(this.DevId, 7, 1);
             }
             if (result != 0)
             {
@@ -1167,7 +1161,7 @@ namespace KxxRLSample
             }
             else
             {
-                result = TUSBKDIO.TUSBKRL_BitSet(Conversions.ToShort(this.DevId), 7, 0);
+                result = TUSBKDIO.TUSBKRL_BitSet(this.DevId, 7, 0);
             }
             if (result != 0)
             {
@@ -1180,7 +1174,7 @@ namespace KxxRLSample
         /// </summary>
         private void Button1_Click(object sender, EventArgs e)
         {
-            short result = TUSBKDIO.TUSBKRL_Set(Conversions.ToShort(this.DevId), Conversions.ToByte(this.RLOFLG));
+            short result = TUSBKDIO.TUSBKRL_Set(this.DevId, (byte)this.RLOFLG);
             if (result != 0)
             {
                 TUSBKDIO.TUSBKRL_ErrorDisp(result);
@@ -1196,13 +1190,13 @@ namespace KxxRLSample
         {
             short result;
             // Indeterminate counts as on here, so only a plain Unchecked sends 0.
-            if (!(this.RLOUT[index].CheckState == CheckState.Unchecked))
+            if (this.RLOUT[index].CheckState != CheckState.Unchecked)
             {
-                result = unchecked((short)(TUSBKDIO.TUSBKRL_BitSet(Conversions.ToShort(this.DevId), Conversions.ToByte(index), 1)));
+                result = TUSBKDIO.TUSBKRL_BitSet(this.DevId, (byte)index, 1);
             }
             else
             {
-                result = unchecked((short)(TUSBKDIO.TUSBKRL_BitSet(Conversions.ToShort(this.DevId), Conversions.ToByte(index), 0)));
+                result = TUSBKDIO.TUSBKRL_BitSet(this.DevId, (byte)index, 0);
             }
             if (result != 0)
             {
@@ -1257,7 +1251,7 @@ namespace KxxRLSample
         /// </summary>
         private void Timer1_Tick(object sender, EventArgs e)
         {
-            if (TUSBKDIO.TUSBKRL_Chk(Conversions.ToShort(this.DevId)) != 0)
+            if (TUSBKDIO.TUSBKRL_Chk(this.DevId) != 0)
             {
                 this.Hide();
             }
@@ -2214,11 +2208,10 @@ namespace KxxRLSample
         }
 
         // Fields
-        private int DevId;
         /// <summary>
-        /// DevId is assigned only by SetId; the handlers narrow it to short with
-        /// Conversions.ToShort for every device call.
+        /// DevId is assigned only by SetId.
         /// </summary>
+        private short DevId;
         private byte[] DOUTStatus;
         /// <summary>
         /// Pending batch output: bit n is the requested state of output n. Buttons update it only
