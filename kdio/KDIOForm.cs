@@ -8,7 +8,6 @@ namespace KxxRLSample
 {
     public class KDIOForm : Form
     {
-        // Methods
         public KDIOForm()
         {
             // Load is hooked before the controls exist, but the RLOUT and RLST arrays are only
@@ -1153,7 +1152,6 @@ namespace KxxRLSample
             }
         }
 
-        // Properties
         internal virtual GroupBox ID1
         {
             get
@@ -2099,7 +2097,6 @@ namespace KxxRLSample
             }
         }
 
-        // Fields
         /// <summary>
         /// DevId is assigned only by SetId.
         /// </summary>
